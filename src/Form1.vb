@@ -165,6 +165,7 @@ Public Class Form1
                             TextBox1.ForeColor = Color.Black
                             TabControl1.Enabled = True
                             Button1.Enabled = True
+                            Button1.Visible = True
                             PictureBox1.Image = My.Resources.Image9
 
                             ' 1073741824 is 1024^3. For example, a card of 16,000,000,000 bytes
@@ -180,6 +181,7 @@ Public Class Form1
                             If drive.AvailableFreeSpace >= 1073741824 Then
                                 Dim fSgb As Double = drive.AvailableFreeSpace / 1024 / 1024 / 1024
                                 TextBox3.Text = "Free Space " & FormatNumber(fSgb, 2) & " GB"
+                                TextBox3.BackColor = Color.Black
                             ElseIf drive.AvailableFreeSpace <= 41943040 Then
                                 Dim fSmb As Double = drive.AvailableFreeSpace / 1024 / 1024
                                 TextBox3.BackColor = Color.Red
