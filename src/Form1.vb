@@ -223,7 +223,7 @@ Public Class Form1
         RichTextBox1.Clear()
         ' The line break is inside the format pattern and is copied through as a literal, which
         ' ends the datetime line.
-        RichTextBox1.AppendText("datetime=" & Format(Now, "yyyy:MM:dd HH:mm:ss" & vbNewLine))
+        RichTextBox1.AppendText("datetime=" & Format(Now, "yyyy\:MM\:dd HH\:mm\:ss" & vbNewLine))
         If RadioButton1.Checked Then
             RichTextBox1.AppendText("datestamp=off" & vbNewLine)
         ElseIf RadioButton2.Checked Then
