@@ -150,9 +150,9 @@ Public Class Form1
 
             Select Case m.WParam
 
-                ' &H8000 is DBT_DEVICEARRIVAL. If several removable drives are ready, each one
-                ' overwrites the fields, so the last drive enumerated sets the path and sizes.
-                Case &H8000 ' device add
+                ' If several removable drives are ready, each one overwrites the fields, so the
+                ' last drive enumerated sets the path and sizes.
+                Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEARRIVAL ' device add
                     For Each drive As System.IO.DriveInfo In System.IO.DriveInfo.GetDrives
 
                         ' TotalSize and AvailableFreeSpace throw on a drive that is not ready, so
@@ -197,9 +197,9 @@ Public Class Form1
                         End If
                     Next
 
-                ' &H8004 is DBT_DEVICEREMOVECOMPLETE. Every removal resets the UI, whichever
-                ' device left, and disabling Button1 keeps the old path from being written.
-                Case &H8004 ' device Remove
+                ' Every removal resets the UI, whichever device left, and disabling Button1 keeps
+                ' the old path from being written.
+                Case WM_DEVICECHANGE_WPPARAMS.DBT_DEVICEREMOVECOMPLETE ' device Remove
                     TextBox1.Text = "Plug in USB, Restart Camera"
                     TextBox1.BackColor = Color.Crimson
                     TextBox1.ForeColor = Color.Gold
