@@ -183,14 +183,13 @@ Public Class Form1
                                 TextBox3.Text = "Free Space " & FormatNumber(fSgb, 2) & " GB"
                                 TextBox3.BackColor = Color.Black
                             ElseIf drive.AvailableFreeSpace <= 41943040 Then
-                                Dim fSmb As Double = drive.AvailableFreeSpace / 1024 / 1024
                                 TextBox3.BackColor = Color.Red
                                 TextBox3.Text = ">>LOW SPACE<<"
                                 Button1.Visible = False
                                 MessageBox.Show("SD card must have atleast 40MB of free space" & vbNewLine & "Please free up space and try again")
                             ElseIf drive.AvailableFreeSpace <= 1073741823 Then
-                                Dim fSmbb As Double = drive.AvailableFreeSpace / 1024 / 1024
-                                TextBox3.Text = "Free Space " & FormatNumber(fSmbb, 2) & " MB"
+                                Dim fSmb As Double = drive.AvailableFreeSpace / 1024 / 1024
+                                TextBox3.Text = "Free Space " & FormatNumber(fSmb, 2) & " MB"
                                 TextBox3.BackColor = Color.Black
                             End If
 
